@@ -137,9 +137,9 @@ Problem:
 
 		Dim TimerStart As Double
 		Dim TimerEnd As Double
-		TimerStart = Timer
+		TimerStart = DateAndTime.Timer
 		TimerEnd = TimerStart + X
-		While Timer < TimerEnd
+		While DateAndTime.Timer < TimerEnd
 			Application.DoEvents()
 			Sleep(100)
 		End While
@@ -217,7 +217,7 @@ Problem:
 
 
 	''' <summary>
-	''' Splits a path on "\" and ".", e.g. "C:\Videos\clip.part1.avi" gives "C:\Videos",
+	''' Splits a path on the folder separator ("\" on Windows) and ".", e.g. "C:\Videos\clip.part1.avi" gives "C:\Videos",
 	''' "clip.part1.avi", "clip.part1" and "avi". With Change set and Extension "mp4", NewFile is
 	''' "C:\Videos\clip.part1.mp4". Without Change it is empty.
 	''' </summary>
@@ -233,16 +233,16 @@ Problem:
 		Dim b As Integer
 		' The trailing backslash is removed so the last segment is the folder name itself.
 		If IsFolder Then 'ends with \, remove it
-			If Microsoft.VisualBasic.Mid(FileOrFolder, Len(FileOrFolder)) = "\" Then
+			If Microsoft.VisualBasic.Mid(FileOrFolder, Len(FileOrFolder)) = IO.Path.DirectorySeparatorChar Then
 				FileOrFolder = Microsoft.VisualBasic.Left(FileOrFolder, Len(FileOrFolder) - 1)
 			End If
 		End If
-		fileParts = Split(FileOrFolder, "\")
+		fileParts = Split(FileOrFolder, IO.Path.DirectorySeparatorChar)
 		For i = LBound(fileParts) To UBound(fileParts) - 1
-			ParentFolder = ParentFolder & "\" & fileParts(i)
+			ParentFolder = ParentFolder & IO.Path.DirectorySeparatorChar & fileParts(i)
 		Next
 		' Removes only the leading separator the loop adds before the first segment.
-		ParentFolder = Replace(ParentFolder, "\", "", 1, 1)
+		ParentFolder = Replace(ParentFolder, IO.Path.DirectorySeparatorChar, "", 1, 1)
 
 		Filename = fileParts(UBound(fileParts))
 		dotParts = Split(Filename, ".")
@@ -259,7 +259,7 @@ Problem:
 		If FileNameNoExt = FileExtension Then FileExtension = ""
 
 		If Change = True Then
-			NewFile = ParentFolder & "\" & FileNameNoExt & "." & Extension
+			NewFile = ParentFolder & IO.Path.DirectorySeparatorChar & FileNameNoExt & "." & Extension
 		End If
 		Select Case What
 			Case ReturnWhat.FileOrFolderName
