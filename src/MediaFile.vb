@@ -212,17 +212,17 @@ Public Class MediaFile
     Public Sub setFileInfo(ByVal theFile As String)
         File = theFile
         Dim FileParts() As String
-        FileParts = Split(theFile, "\")
+        FileParts = Split(theFile, IO.Path.DirectorySeparatorChar)
         Dim i As Integer
 
         Dim NewPath As String = ""
         For i = LBound(FileParts) To UBound(FileParts) - 1
-            NewPath = NewPath & "\" & FileParts(i)
+            NewPath = NewPath & IO.Path.DirectorySeparatorChar & FileParts(i)
         Next
         ' Only the first backslash is removed, the one the loop adds before the first segment.
-        NewPath = Replace(NewPath, "\", "", 1, 1)
+        NewPath = Replace(NewPath, IO.Path.DirectorySeparatorChar, "", 1, 1)
         parentFolder = NewPath
-        NewPath = NewPath & "\"
+        NewPath = NewPath & IO.Path.DirectorySeparatorChar
 
         Path = NewPath
         Name = FileParts(UBound(FileParts))

@@ -16,9 +16,9 @@ Public Class _Job
         Dim newOutfilePath As String
         ' A blank Extension gives an output with no extension, e.g. "C:\Out\clip".
         If Trim(Extension) = "" Then
-            newOutfilePath = Path & "\" & inputFile.Title
+            newOutfilePath = Path & IO.Path.DirectorySeparatorChar & inputFile.Title
         Else
-            newOutfilePath = Path & "\" & inputFile.Title & "." & Extension
+            newOutfilePath = Path & IO.Path.DirectorySeparatorChar & inputFile.Title & "." & Extension
         End If
         outputFile.setFileInfo(newOutfilePath)
     End Sub
