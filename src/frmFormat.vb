@@ -602,7 +602,7 @@ Public Class frmFormat
         ' QScale starts disabled. It is enabled only when video is converted, the format is not a
         ' fixed target and the codec is not one of those listed; the Exit Sub leaves it disabled.
         ' Codec_Video here already holds the default set in the branch above, through the
-        ' TextChanged handler.
+        ' SelectedIndexChanged handler.
         frmVideo.grpVideo_QScale.Enabled = False
         If optVideo_Convert.Checked Then
             Select Case Format
@@ -1168,7 +1168,7 @@ Public Class frmFormat
     ''' Codec_Video must be mapped before the defaults are reset, because SetVideoCodecDefaults
     ''' reads Codec_Video and Format.
     ''' </summary>
-    Private Sub cmbVideo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideo_Codec.TextChanged
+    Private Sub cmbVideo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideo_Codec.SelectedIndexChanged
 
         SetVideoCodec()
         SetVideoCodecDefaults()
@@ -1179,16 +1179,16 @@ Public Class frmFormat
     ''' Codec_Audio must be mapped before the defaults are reset, because SetAudioCodecDefaults
     ''' reads Codec_Audio and Format.
     ''' </summary>
-    Private Sub cmbAudio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAudio_Codec.TextChanged
+    Private Sub cmbAudio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAudio_Codec.SelectedIndexChanged
         SetAudioCodec()
         SetAudioCodecDefaults()
         ShowNavOptions()
     End Sub
 
-    Private Sub cmbFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFormat.TextChanged
+    Private Sub cmbFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFormat.SelectedIndexChanged
         SetFormat()
         ' SetFormat must run before ChangeCodecList. Filling the codec lists sets
-        ' cmbVideo_Codec.Text and cmbAudio_Codec.Text, which fires their TextChanged handlers, and
+        ' cmbVideo_Codec.Text and cmbAudio_Codec.Text, which fires their SelectedIndexChanged handlers, and
         ' those handlers and the QScale check at the end of ChangeCodecList all read Format.
         ChangeCodecList()
         ShowNavOptions()
