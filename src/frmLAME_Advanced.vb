@@ -57,7 +57,7 @@ Public Class frmLAME_Advanced
         End If
 
         If chkIDCTCmp.Checked = True Then
-            Command = Command + " -idct " + cmbIDCTCmp.Text
+            Command = Command + " -ildctcmp " + cmbIDCTCmp.Text
 
         End If
 
