@@ -106,6 +106,8 @@ Public Class frmPreferences
         Call setFonts(My.Forms.frmAudio)
         Call setFonts(My.Forms.frmAdvancedOptions)
         Call setFonts(My.Forms.frmTime)
+        ' The MediaInfo report keeps its columns in the mono font.
+        My.Forms.frmMainSub.txtInfo.Font = My.Settings.MonoFont
 
 
 
