@@ -63,13 +63,18 @@ Public Class frmProgress
         Proc.BeginErrorReadLine()
         Do
             Application.DoEvents()
-            If Duration > 0 Then
-                pbProgress.Value = getProgress(Elapsed, Duration)
-                lblProgress.Text = pbProgress.Value & "%"
-            End If
+            ShowProgress(Duration)
             Threading.Thread.Sleep(100)
         Loop While Not Proc.HasExited
         Proc.WaitForExit()
+        ShowProgress(Duration)
+    End Sub
+
+    Private Sub ShowProgress(ByVal Duration As Integer)
+        If Duration > 0 Then
+            pbProgress.Value = getProgress(Elapsed, Duration)
+            lblProgress.Text = pbProgress.Value & "%"
+        End If
     End Sub
 
     Private Sub ReadProgress(ByVal sender As Object, ByVal e As DataReceivedEventArgs)

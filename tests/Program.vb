@@ -62,19 +62,32 @@ Public Module Program
 
     ''' <summary>
     ''' Runs Body while a timer hands each window that opens modally to the next Reply, which
-    ''' closes it. Returns the caption and text of each window answered.
+    ''' closes it; a Reply that fails, or a window with no Reply left, is closed and fails the test.
+    ''' Returns the caption and text of each window answered.
     ''' </summary>
     Public Function Answer(ByVal Body As Action, ByVal ParamArray Replies() As Action(Of Form)) As List(Of String)
         Dim Seen As New List(Of String)
         Dim Handled As New HashSet(Of Form)
         Dim Pending As New Queue(Of Action(Of Form))(Replies)
+        Dim Failure As ExceptionDispatchInfo = Nothing
         Dim Tick As New System.Windows.Forms.Timer With {.Interval = 150}
         AddHandler Tick.Tick, Sub()
                                   For Each F As Form In Application.OpenForms
-                                      If F.Modal And F.Visible And Not Handled.Contains(F) And Pending.Count > 0 Then
+                                      If F.Modal And F.Visible And Not Handled.Contains(F) Then
                                           Handled.Add(F)
                                           Seen.Add(F.Text & ": " & MessageOf(F))
-                                          Pending.Dequeue()(F)
+                                          Dim Reply As Action(Of Form) = If(Pending.Count > 0, Pending.Dequeue(), Nothing)
+                                          ' Run from the message loop, as the timer does not tick again while its
+                                          ' handler runs, and a Reply may open a window of its own.
+                                          F.BeginInvoke(New MethodInvoker(Sub()
+                                                                              Try
+                                                                                  If Reply Is Nothing Then Throw New Xunit.Sdk.XunitException("Unexpected window " & F.Text)
+                                                                                  Reply(F)
+                                                                              Catch ex As Exception
+                                                                                  If Failure Is Nothing Then Failure = ExceptionDispatchInfo.Capture(ex)
+                                                                                  F.DialogResult = DialogResult.Cancel
+                                                                              End Try
+                                                                          End Sub))
                                           Exit For
                                       End If
                                   Next
@@ -85,6 +98,7 @@ Public Module Program
         Finally
             Tick.Dispose()
         End Try
+        If Failure IsNot Nothing Then Failure.Throw()
         Assert.Empty(Pending)
         Return Seen
     End Function

@@ -1,5 +1,3 @@
-Imports System.Drawing
-
 ''' <summary>
 ''' The queue: Add, the info panel, Remove, Clear and Play, and the MediaInfo report they read.
 ''' </summary>

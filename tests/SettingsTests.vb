@@ -91,6 +91,8 @@ Public Class SettingsTests
                      Assert.Equal(" -f avi -vcodec mpeg4 -qscale 10 -s 352x288 -r 15 -aspect 16:9 -acodec libmp3lame -ab 192k -ac 1 -ar 22050hz -vol 512 -y -me_method umh -mbd rd", Format.ArgumentString)
                  Finally
                      Video.optVideo_Aspect_NoChange.Checked = True
+                     Video.optVideo_Framerate_PAL.Checked = True
+                     Video.optVideo_Resolution_NoChange.Checked = True
                      Audio.chkAudio_Volume.Checked = False
                      Format.cmbFormat.Text = "MPEG-4 ( MP4 )"
                  End Try
@@ -106,7 +108,7 @@ Public Class SettingsTests
                  Try
                      Advanced.cmbThreads.Text = "3"
                      Advanced.chkMultithreading.Checked = True
-                     Answer(Sub() Advanced.cmdAdvanced.PerformClick(), Sub(F)
+                     Answer(Sub() Raise(Advanced.cmdAdvanced, "OnClick", EventArgs.Empty), Sub(F)
                                                                           Options.chkDeinterlace.Checked = True
                                                                           Options.cmdClose.PerformClick()
                                                                       End Sub)
@@ -144,13 +146,65 @@ Public Class SettingsTests
                  Assert.Equal(" -f adts -vn -acodec libfaac -ab 128k -ac 2 -y", ArgumentsFor("Advanced Audio Coding ( AAC )"))
                  ' Raw PCM takes its container from the codec picked before, and sends no bitrate.
                  ArgumentsFor("PCM Audio ( PCM )")
-                 Assert.Equal(" -f s16le -vn -acodec pcm_s16le -ac 2 -y", ArgumentsFor("PCM Audio ( PCM )"))
+                 Format.SetFormat()
+                 Format.SetArgumentString()
+                 Assert.Equal(" -f s16le -vn -acodec pcm_s16le -ac 2 -y", Format.ArgumentString)
                  ' A fixed target sends only its preset, named after the frame rate.
                  ArgumentsFor("Video CD Format")
                  MyProject.Forms.frmVideo.optVideo_Framerate_NTSC.Checked = True
                  Format.SetArgumentString()
                  Assert.Equal(" -target ntsc-vcd -y -me_method umh -mbd rd", Format.ArgumentString)
                  Format.cmbFormat.Text = "MPEG-4 ( MP4 )"
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub VolumeAndBitrateSlidersShowTheirSteps()
+        OnUI(Sub()
+                 Dim Audio As frmAudio = MyProject.Forms.frmAudio
+                 Audio.trbAudio_Volume.Value = 7
+                 Raise(Audio.trbAudio_Volume, "OnScroll", EventArgs.Empty)
+                 Assert.Equal("179 70%", Audio.txtAudio_Volume.Text & " " & Audio.txtAudio_Volume_Percent.Text)
+                 Audio.trbAudio_Volume.Value = 10
+                 Raise(Audio.trbAudio_Volume, "OnScroll", EventArgs.Empty)
+                 Assert.Equal("256 100%", Audio.txtAudio_Volume.Text & " " & Audio.txtAudio_Volume_Percent.Text)
+
+                 ArgumentsFor("Adaptive Multi-Rate Audio ( AMR )", Audio:="AMR Narrowband")
+                 Assert.Equal("7.40 kbps", Audio.txtAudio_Bitrate.Text)
+                 Audio.trbAudio_Bitrate.Value = 3
+                 Raise(Audio.trbAudio_Bitrate, "OnScroll", EventArgs.Empty)
+                 Format.SetArgumentString()
+                 Assert.Equal(" -f amr -vn -acodec libamr_nb -ab 5.90k -ac 1 -ar 8000hz -y", Format.ArgumentString)
+                 ArgumentsFor("MPEG-4 ( MP4 )")
+                 Audio.trbAudio_Bitrate.Value = 200
+                 Raise(Audio.trbAudio_Bitrate, "OnScroll", EventArgs.Empty)
+                 Assert.Equal("200 kbps", Audio.txtAudio_Bitrate.Text)
+             End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TickedFlagsAreGroupedUnderFlagsAndFlags2()
+        OnUI(Sub()
+                 Dim Options As frmLAME_Advanced = MyProject.Forms.frmLAME_Advanced
+                 Dim Ticked() As CheckBox = {Options.chkMV4, Options.chkQPEL, Options.chkSLICE, Options.chkFAST, Options.chkWPRED}
+                 Try
+                     Assert.Equal(" -me_method umh -mbd rd", Options.getMoreOptions())
+                     For Each Box As CheckBox In Ticked
+                         Box.Checked = True
+                     Next
+                     Assert.Equal(" -me_method umh -mbd rd -flags mv4 qpel slice -flags2 fast wpred", Options.getMoreOptions())
+                     Options.chkMe.Checked = False
+                     Options.chkMBD.Checked = False
+                     Options.chkFAST.Checked = False
+                     Options.chkWPRED.Checked = False
+                     Assert.Equal(" -flags mv4 qpel slice", Options.getMoreOptions())
+                 Finally
+                     For Each Box As CheckBox In Ticked
+                         Box.Checked = False
+                     Next
+                     Options.chkMe.Checked = True
+                     Options.chkMBD.Checked = True
+                 End Try
              End Sub)
     End Sub
 End Class
