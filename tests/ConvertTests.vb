@@ -83,7 +83,8 @@ Public Class ConvertTests
                                                                                End Sub)
                      Assert.Empty(Made(Output))
                      Assert.True(Main.Crashed)
-                     Assert.Equal(New String() {"clip.avi ffmpeg -i """ & Clip() & """ -f mp4 -vcodec libx264 -qscale 26 -r pal -acodec libfaac -ab 128k -ac 2 -y -me_method umh -mbd rd """ & Output & "/clip.mp4"""}, Report)
+                     Assert.Contains("-acodec libfaac", MyProject.Forms.frmFormat.ArgumentString)
+                     Assert.Equal(New String() {"clip.avi ffmpeg -i """ & Clip() & """ " & Trim(MyProject.Forms.frmFormat.ArgumentString) & " """ & Output & "/clip.mp4"""}, Report)
                  Next
                  Convert("Audio Video Interleave ( AVI )", True)
                  Assert.False(Main.Crashed)

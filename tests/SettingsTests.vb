@@ -179,6 +179,8 @@ Public Class SettingsTests
                  Audio.trbAudio_Bitrate.Value = 200
                  Raise(Audio.trbAudio_Bitrate, "OnScroll", EventArgs.Empty)
                  Assert.Equal("200 kbps", Audio.txtAudio_Bitrate.Text)
+                 ArgumentsFor("Audio Video Interleave ( AVI )")
+                 ArgumentsFor("MPEG-4 ( MP4 )")
              End Sub)
     End Sub
 
