@@ -42,6 +42,24 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub StylesOutsideTheListsAreSavedAsNormalWithRegularFonts()
+        OnUI(Sub()
+                 Dim Options As frmPreferences = MyProject.Forms.frmPreferences
+                 Try
+                     Options.cmbTabStyles.Text = "Rounded"
+                     Options.cmbButtons.Text = "Buttons"
+                     Options.dlgTextFont.Font = New Font("DejaVu Sans", 9, FontStyle.Bold Or FontStyle.Italic)
+                     Options.savePrefs()
+                     Assert.Equal("Normal Normal", MySettings.Default.TabStyles & " " & MySettings.Default.ButtonStyles)
+                     Assert.Equal(FontStyle.Regular, MySettings.Default.TextFont.Style)
+                 Finally
+                     MySettings.Default.Reset()
+                     Options.setPreferences()
+                 End Try
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AboutShowsNameAndVersionAndHandsEachLinkToTheOpener()
         OnUI(Sub()
                  Dim Opener As String = NewFolder("opener")
