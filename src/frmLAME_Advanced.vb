@@ -390,11 +390,12 @@ Public Class frmLAME_Advanced
     End Sub
 
     ''' <summary>
-    ''' Hide keeps this instance and its control states, so getMoreOptions can still read them after
-    ''' the dialog is dismissed. With ControlBox off, this button is the only way out.
+    ''' Ending the dialog through its result hides it but keeps this instance and its control states,
+    ''' so getMoreOptions can still read them after the dialog is dismissed. With ControlBox off, this
+    ''' button is the only way out.
     ''' </summary>
     Private Sub cmdClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdClose.Click
-        Me.Hide()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub chkIDCTCmp_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkIDCTCmp.CheckedChanged

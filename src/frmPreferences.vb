@@ -165,7 +165,7 @@ Public Class frmPreferences
 
         My.Settings.Save()
 
-        Me.Hide()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Private Sub cmdMonoFont_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdMonoFont.Click

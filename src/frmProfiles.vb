@@ -49,7 +49,7 @@ Public Class frmProfiles
     Private Sub cmdOK_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmdOK.Click
         ' Saves even when unlocked, so LastProfile holds whatever text is shown.
         SaveSettings()
-        Me.Hide()
+        Me.DialogResult = Windows.Forms.DialogResult.OK
     End Sub
 
     Public Sub Lock()

@@ -62,8 +62,8 @@ Public Module Program
 
     ''' <summary>
     ''' Runs Body while a timer hands each window that opens modally to the next Reply, which
-    ''' closes it; a Reply that fails, or a window with no Reply left, is closed and fails the test.
-    ''' Returns the caption and text of each window answered.
+    ''' closes it; a Reply that fails, or a window with no Reply left, is closed and fails the test,
+    ''' and so does a main window left disabled. Returns the caption and text of each window answered.
     ''' </summary>
     Public Function Answer(ByVal Body As Action, ByVal ParamArray Replies() As Action(Of Form)) As List(Of String)
         Dim Seen As New List(Of String)
@@ -99,6 +99,7 @@ Public Module Program
             Tick.Dispose()
         End Try
         If Failure IsNot Nothing Then Failure.Throw()
+        Assert.True(Main.Enabled, "The main window was left disabled")
         Assert.Empty(Pending)
         Return Seen
     End Function
