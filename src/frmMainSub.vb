@@ -29,5 +29,6 @@ Public Class frmMainSub
 
     Private Sub mnuInfoPanel_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuInfoPanel.Click
         frmMain.ToggleInfoPanel()
+        frmMain.resizeForm()
     End Sub
 End Class

@@ -70,6 +70,7 @@ Public Class QueueTests
                  Sub_.mnuInfoPanel.PerformClick()
                  Assert.Same(Main.pSingle, Files.Parent)
                  Assert.False(Sub_.pDouble.Visible)
+                 Assert.Equal(Main.pSingle.Width - 10, Files.Width)
 
                  Raise(Files, "OnItemMouseHover", New ListViewItemMouseHoverEventArgs(Files.Items(2)))
                  Assert.Equal(Main.Jobs(2).Warnings.Message, Main.ttInfo.GetToolTip(Files))
