@@ -53,6 +53,9 @@ Partial Class frmProgress
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(8.0!, 16.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        'Under Mono a form with no ControlBox loses the caption's height from its client area
+        'when its Text is set after its ClientSize.
+        Me.Text = "Converting"
         Me.ClientSize = New System.Drawing.Size(480, 104)
         Me.ControlBox = False
         Me.Controls.Add(Me.lblProgress)
@@ -60,7 +63,6 @@ Partial Class frmProgress
         Me.Controls.Add(Me.lblFile)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = "frmProgress"
-        Me.Text = "Converting"
         Me.ResumeLayout(False)
 
     End Sub

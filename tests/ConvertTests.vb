@@ -150,6 +150,7 @@ Public Class ConvertTests
                  MyProject.Forms.frmFormat.cmbFormat.Text = "Audio Video Interleave ( AVI )"
                  Dim Progress As frmProgress = MyProject.Forms.frmProgress
                  Progress.Show()
+                 Assert.True(Progress.lblProgress.Bottom <= Progress.ClientSize.Height)
                  Dim Shown As New List(Of String)
                  For Each Duration As Integer In {3, 0}
                      Queue(Clip())
