@@ -85,177 +85,177 @@ Public Class frmLAME_Advanced
 
         End If
 
-        ' The switch is written once, with each ticked flag added as its own word. For example,
-        ' ticking MV4 and QPEL adds " -flags mv4 qpel".
+        ' The switch is written once, with each ticked flag joined to its one value. For example,
+        ' ticking MV4 and QPEL adds " -flags +mv4+qpel".
         If useFlags() = True Then
-            Command += " -flags"
+            Command += " -flags "
             If chkMV4.Checked = True Then
-                Command += " mv4"
+                Command += "+mv4"
 
             End If
 
             If chkOBMC.Checked = True Then
-                Command += " obmc"
+                Command += "+obmc"
 
             End If
 
             If chkQPEL.Checked = True Then
-                Command += " qpel"
+                Command += "+qpel"
 
             End If
 
             If chkLOOP.Checked = True Then
-                Command += " loop"
+                Command += "+loop"
 
             End If
 
             If chkGMC.Checked = True Then
-                Command += " gmc"
+                Command += "+gmc"
 
             End If
 
             If chkMV0.Checked = True Then
-                Command += " MV0"
+                Command += "+MV0"
 
             End If
 
             If chkPART.Checked = True Then
-                Command += " part"
+                Command += "+part"
 
             End If
 
             If chkGRAY.Checked = True Then
-                Command += " gray"
+                Command += "+gray"
 
             End If
 
             If chkPSNR.Checked = True Then
-                Command += " psnr"
+                Command += "+psnr"
 
             End If
 
             If chkNAQ.Checked = True Then
-                Command += " naq"
+                Command += "+naq"
 
             End If
 
             If chkILDCT.Checked = True Then
-                Command += " ildct"
+                Command += "+ildct"
 
             End If
 
             If chkLOWDELAY.Checked = True Then
-                Command += " low_delay"
+                Command += "+low_delay"
 
             End If
 
             If chkALT.Checked = True Then
-                Command += " alt"
+                Command += "+alt"
 
             End If
 
             If chkTRELL.Checked = True Then
-                Command += " trell"
+                Command += "+trell"
 
             End If
 
             If chkBITEXACT.Checked = True Then
-                Command += " bitexact"
+                Command += "+bitexact"
 
             End If
 
             If chkAIC.Checked = True Then
-                Command += " aic"
+                Command += "+aic"
 
             End If
 
             If chkUMV.Checked = True Then
-                Command += " umv"
+                Command += "+umv"
 
             End If
 
             If chkSLICE.Checked = True Then
-                Command += " slice"
+                Command += "+slice"
             End If
 
             If chkILME.Checked = True Then
-                Command += " ilme"
+                Command += "+ilme"
 
             End If
 
             If chkSCAN_OFFSET.Checked = True Then
-                Command += " scan_offset"
+                Command += "+scan_offset"
 
             End If
 
             If chkCGOP.Checked = True Then
-                Command += " cgop"
+                Command += "+cgop"
 
             End If
         End If
         ' Only the boxes in panelFlags2 count for useFlags2. A box moved out of that panel would
         ' still append its word but not the " -flags2" that should come before it.
         If useFlags2() = True Then
-            Command += " -flags2"
+            Command += " -flags2 "
 
             If chkFAST.Checked = True Then
-                Command += " fast"
+                Command += "+fast"
             End If
 
             If chkSGOP.Checked = True Then
-                Command += " sgop "
+                Command += "+sgop"
             End If
 
             If chkNOOUT.Checked = True Then
-                Command += " noout"
+                Command += "+noout"
             End If
 
             If chkLOCAL_HEADER.Checked = True Then
-                Command += " local_header "
+                Command += "+local_header"
             End If
 
             If chkBPYRAMID.Checked = True Then
-                Command += " bpyramid"
+                Command += "+bpyramid"
             End If
 
             If chkWPRED.Checked = True Then
-                Command += " wpred"
+                Command += "+wpred"
             End If
 
             If chkMIXED_REFS.Checked = True Then
-                Command += " mixed_refs"
+                Command += "+mixed_refs"
             End If
 
             If chkDCT8x8.Checked = True Then
-                Command += " dct8x8"
+                Command += "+dct8x8"
             End If
 
             If chkFASTPSKIP.Checked = True Then
-                Command += " fastpskip"
+                Command += "+fastpskip"
             End If
 
             If chkAUD.Checked = True Then
-                Command += " aud"
+                Command += "+aud"
             End If
 
             If chkBRDO.Checked = True Then
-                Command += " brdo"
+                Command += "+brdo"
             End If
 
             If chkSKIPRD.Checked = True Then
-                Command += " skiprd"
+                Command += "+skiprd"
             End If
 
             If chkIVLC.Checked = True Then
-                Command += " ivlc"
+                Command += "+ivlc"
             End If
 
             If chkDROP_FRAME_TIMECODE.Checked = True Then
-                Command += " drop_frame_timecode"
+                Command += "+drop_frame_timecode"
             End If
 
             If chkNON_LINEAR_Q.Checked = True Then
-                Command += " non_linear_q"
+                Command += "+non_linear_q"
             End If
         End If
         Return Command
