@@ -1050,8 +1050,8 @@ Public Class frmFormat
                     ' getChannels always returns "1" or "2", so -ac is always present when audio
                     ' is converted.
                     If getChannels() <> "" Then ArgumentString = ArgumentString & " -ac " & getChannels()
-                    ' The rate text is passed with an "hz" suffix: "48000" becomes "-ar 48000hz".
-                    If frmAudio.optAudio_SamplingRate_Change.Checked = True And frmAudio.cmbAudio_SamplingRate.Text <> "" Then ArgumentString = ArgumentString & " -ar " & getFrequency() & "hz"
+                    ' The rate text is passed as the number alone: "48000" becomes "-ar 48000".
+                    If frmAudio.optAudio_SamplingRate_Change.Checked = True And frmAudio.cmbAudio_SamplingRate.Text <> "" Then ArgumentString = ArgumentString & " -ar " & getFrequency()
 
                     If frmAudio.chkAudio_Volume.Checked = True Then ArgumentString = ArgumentString & " -vol " & frmAudio.txtAudio_Volume.Text
                 End If

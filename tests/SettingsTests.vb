@@ -88,7 +88,7 @@ Public Class SettingsTests
                      Audio.trbAudio_Volume.Value = 20
                      Raise(Audio.trbAudio_Volume, "OnScroll", EventArgs.Empty)
                      Format.SetArgumentString()
-                     Assert.Equal(" -f avi -vcodec mpeg4 -qscale 10 -s 352x288 -r 15 -aspect 16:9 -acodec libmp3lame -ab 192k -ac 1 -ar 22050hz -vol 512 -y -me_method umh -mbd rd", Format.ArgumentString)
+                     Assert.Equal(" -f avi -vcodec mpeg4 -qscale 10 -s 352x288 -r 15 -aspect 16:9 -acodec libmp3lame -ab 192k -ac 1 -ar 22050 -vol 512 -y -me_method umh -mbd rd", Format.ArgumentString)
                  Finally
                      Video.optVideo_Aspect_NoChange.Checked = True
                      Video.optVideo_Framerate_PAL.Checked = True
@@ -174,7 +174,7 @@ Public Class SettingsTests
                  Audio.trbAudio_Bitrate.Value = 3
                  Raise(Audio.trbAudio_Bitrate, "OnScroll", EventArgs.Empty)
                  Format.SetArgumentString()
-                 Assert.Equal(" -f amr -vn -acodec libamr_nb -ab 5.90k -ac 1 -ar 8000hz -y", Format.ArgumentString)
+                 Assert.Equal(" -f amr -vn -acodec libamr_nb -ab 5.90k -ac 1 -ar 8000 -y", Format.ArgumentString)
                  ArgumentsFor("MPEG-4 ( MP4 )")
                  Audio.trbAudio_Bitrate.Value = 200
                  Raise(Audio.trbAudio_Bitrate, "OnScroll", EventArgs.Empty)
