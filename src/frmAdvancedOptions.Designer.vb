@@ -83,7 +83,6 @@ Partial Class frmAdvancedOptions
         Me.cmbThreads.Name = "cmbThreads"
         Me.cmbThreads.Size = New System.Drawing.Size(79, 24)
         Me.cmbThreads.TabIndex = 19
-        Me.cmbThreads.Text = "2"
         '
         'lblThreads
         '

@@ -143,11 +143,12 @@ Public Class frmPreferences
         End Select
 
 
-        ' Also pushes the saved thread settings into frmAdvancedOptions.
-        My.Forms.frmAdvancedOptions.chkMultithreading.Checked = My.Settings.Multithread
-
-
+        ' Also pushes the saved thread settings into frmAdvancedOptions, the count first: the list
+        ' starts empty, and the tick's handler saves whatever count it shows.
         My.Forms.frmAdvancedOptions.cmbThreads.Text = CStr(My.Settings.Threads)
+
+
+        My.Forms.frmAdvancedOptions.chkMultithreading.Checked = My.Settings.Multithread
         ' Checking one option unchecks the other and raises optProgress_Console_CheckedChanged,
         ' which saves the same value again.
         optProgress_Window.Checked = My.Settings.ShowProgressWindow

@@ -114,8 +114,20 @@ Public Class SettingsTests
                                                                       End Sub)
                      Format.SetArgumentString()
                      Assert.Equal(" -f avi -vcodec libxvid -qscale 4 -r pal -acodec libmp3lame -ab 128k -ac 2 -threads 3 -y -deinterlace -me_method umh -mbd rd", Format.ArgumentString)
+                     ' A restart makes the page anew, then brings back the saved count with the tick.
+                     Advanced.chkMultithreading.Checked = False
+                     MySettings.Default.Multithread = True
+                     Using Restarted As New frmAdvancedOptions
+                     End Using
+                     Assert.Equal(3, MySettings.Default.Threads)
+                     Advanced.cmbThreads.Text = "2"
+                     MySettings.Default.Threads = 3
+                     MyProject.Forms.frmPreferences.setPreferences()
+                     Format.SetArgumentString()
+                     Assert.Contains(" -threads 3 ", Format.ArgumentString)
                  Finally
                      Advanced.chkMultithreading.Checked = False
+                     MySettings.Default.Multithread = False
                      Options.chkDeinterlace.Checked = False
                  End Try
              End Sub)
