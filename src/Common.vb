@@ -64,8 +64,9 @@ Problem:
 
 	End Function
 	''' <summary>
-	''' Runs the program without a window, waits for it to exit, then returns everything it wrote to
-	''' standard output.
+	''' Runs the program without a window, reads everything it writes to standard output, waits for
+	''' it to exit, then returns that text. Standard error is read and dropped meanwhile, so that
+	''' neither pipe fills and blocks the program.
 	''' </summary>
 	Public Function ExecuteAndCaptureConsoleOutput(ByVal FileName As String, ByVal Arguments As String) As String
 		Dim processInfo As New ProcessStartInfo
@@ -81,8 +82,10 @@ Problem:
 		processInfo.RedirectStandardError() = True
 		process.StartInfo() = processInfo
 		process.Start()
+		process.BeginErrorReadLine()
+		ExecuteAndCaptureConsoleOutput = process.StandardOutput.ReadToEnd()
 		process.WaitForExit()
-		Return (process.StandardOutput.ReadToEnd())
+		process.Close()
 
 	End Function
 
@@ -104,8 +107,10 @@ Problem:
 		processInfo.RedirectStandardError() = True
 		process.StartInfo() = processInfo
 		process.Start()
+		process.BeginOutputReadLine()
+		ExecuteAndCaptureConsoleError = process.StandardError.ReadToEnd()
 		process.WaitForExit()
-		Return (process.StandardError.ReadToEnd())
+		process.Close()
 	End Function
 
 

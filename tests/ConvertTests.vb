@@ -132,6 +132,16 @@ Public Class ConvertTests
     End Sub
 
     <Fact>
+    Public Sub ConsoleCapturesComeBackWholeWhenTheOtherStreamFillsItsPipe()
+        ' ffmpeg writes its full help, far more than a pipe holds, to standard output.
+        Dim Help = Task.Run(Function() ExecuteAndCaptureConsoleOutput("ffmpeg", "-hide_banner -h full"))
+        Dim Banner = Task.Run(Function() ExecuteAndCaptureConsoleError("ffmpeg", "-h full"))
+        Assert.True(Task.WaitAll({Help, Banner}, 30000), "A capture never returned")
+        Assert.Contains("always try a mb with mv=<0,0>", Help.Result)
+        Assert.StartsWith("ffmpeg version", Banner.Result)
+    End Sub
+
+    <Fact>
     Public Sub ProgressIsReadFromFFmpegsTimeAgainstTheDuration()
         Dim Progress As New frmProgress
         Assert.Equal(62.5, Progress.getSeconds("frame=   75 fps=0.0 q=4.0 size=  127kB time=00:01:02.50 bitrate= 346.2kbits/s"))
