@@ -10,8 +10,9 @@ Public Class frmAdvancedOptions
         End If
 
         My.Settings.Multithread = chkMultithreading.Checked
-        ' Also saved here, because combo text typed by hand raises no SelectedIndexChanged.
-        My.Settings.Threads = CInt(Int(cmbThreads.Text))
+        ' Also saved here, because combo text typed by hand raises no SelectedIndexChanged. Text that
+        ' is no number leaves the saved count as it was.
+        If IsNumeric(cmbThreads.Text) Then My.Settings.Threads = CInt(Int(cmbThreads.Text))
         My.Settings.Save()
     End Sub
 

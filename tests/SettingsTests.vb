@@ -125,6 +125,10 @@ Public Class SettingsTests
                      MyProject.Forms.frmPreferences.setPreferences()
                      Format.SetArgumentString()
                      Assert.Contains(" -threads 3 ", Format.ArgumentString)
+                     ' Text typed by hand that is no number saves no count but the tick.
+                     Advanced.cmbThreads.Text = "many"
+                     Advanced.chkMultithreading.Checked = False
+                     Assert.False(MySettings.Default.Multithread)
                  Finally
                      Advanced.chkMultithreading.Checked = False
                      MySettings.Default.Multithread = False
