@@ -88,9 +88,9 @@ Public Class frmFormat
             Case "Windows Media Audio ( WMA )" : Format = "asf"
             Case "Waveform Audio ( WAV )" : Format = "wav"
             Case "Adaptive Multi-Rate Audio ( AMR )" : Format = "amr"
-            ' For raw PCM the container name comes from the audio codec chosen before this call,
-            ' because ChangeCodecList only runs after SetFormat. If Codec_Audio holds none of the
-            ' six PCM names, Format stays as the empty string set above.
+            ' For raw PCM the container name comes from the audio codec, so picking a codec calls
+            ' this again. If Codec_Audio holds none of the six PCM names, Format stays as the empty
+            ' string set above.
             Case "PCM Audio ( PCM )"
                 Select Case Codec_Audio
                     Case "pcm_s16le" : Format = "s16le"
@@ -1181,6 +1181,7 @@ Public Class frmFormat
     ''' </summary>
     Private Sub cmbAudio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAudio_Codec.SelectedIndexChanged
         SetAudioCodec()
+        SetFormat()
         SetAudioCodecDefaults()
         ShowNavOptions()
     End Sub

@@ -160,11 +160,9 @@ Public Class SettingsTests
                  Assert.False(Format.grpVideo.Visible)
                  Assert.Equal(" -f asf -vcodec wmv2 -qscale 4 -r pal -acodec wmav2 -ab 128k -ac 2 -y -me_method umh -mbd rd", ArgumentsFor("Windows Media Format ( WMV )"))
                  Assert.Equal(" -f adts -vn -acodec libfaac -ab 128k -ac 2 -y", ArgumentsFor("Advanced Audio Coding ( AAC )"))
-                 ' Raw PCM takes its container from the codec picked before, and sends no bitrate.
-                 ArgumentsFor("PCM Audio ( PCM )")
-                 Format.SetFormat()
-                 Format.SetArgumentString()
-                 Assert.Equal(" -f s16le -vn -acodec pcm_s16le -ac 2 -y", Format.ArgumentString)
+                 ' Raw PCM takes its container from the codec picked, and sends no bitrate.
+                 Assert.Equal(" -f s16le -vn -acodec pcm_s16le -ac 2 -y", ArgumentsFor("PCM Audio ( PCM )"))
+                 Assert.Equal(" -f u8 -vn -acodec pcm_u8 -ac 2 -y", ArgumentsFor("PCM Audio ( PCM )", Audio:="PCM_u8"))
                  ' A fixed target sends only its preset, named after the frame rate.
                  ArgumentsFor("Video CD Format")
                  MyProject.Forms.frmVideo.optVideo_Framerate_NTSC.Checked = True
