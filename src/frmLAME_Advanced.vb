@@ -115,7 +115,7 @@ Public Class frmLAME_Advanced
             End If
 
             If chkMV0.Checked = True Then
-                Command += "+MV0"
+                Command += "+mv0"
 
             End If
 

@@ -202,18 +202,18 @@ Public Class SettingsTests
     Public Sub TickedFlagsAreGroupedUnderFlagsAndFlags2()
         OnUI(Sub()
                  Dim Options As frmLAME_Advanced = MyProject.Forms.frmLAME_Advanced
-                 Dim Ticked() As CheckBox = {Options.chkMV4, Options.chkQPEL, Options.chkSLICE, Options.chkFAST, Options.chkLOCAL_HEADER}
+                 Dim Ticked() As CheckBox = {Options.chkMV4, Options.chkQPEL, Options.chkMV0, Options.chkSLICE, Options.chkFAST, Options.chkLOCAL_HEADER}
                  Try
                      Assert.Equal(" -me_method umh -mbd rd", Options.getMoreOptions())
                      For Each Box As CheckBox In Ticked
                          Box.Checked = True
                      Next
-                     Assert.Equal(" -me_method umh -mbd rd -flags +mv4+qpel+slice -flags2 +fast+local_header", Options.getMoreOptions())
+                     Assert.Equal(" -me_method umh -mbd rd -flags +mv4+qpel+mv0+slice -flags2 +fast+local_header", Options.getMoreOptions())
                      Options.chkMe.Checked = False
                      Options.chkMBD.Checked = False
                      Options.chkFAST.Checked = False
                      Options.chkLOCAL_HEADER.Checked = False
-                     Assert.Equal(" -flags +mv4+qpel+slice", Options.getMoreOptions())
+                     Assert.Equal(" -flags +mv4+qpel+mv0+slice", Options.getMoreOptions())
                  Finally
                      For Each Box As CheckBox In Ticked
                          Box.Checked = False
