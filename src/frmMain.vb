@@ -384,11 +384,13 @@ Public Class frmMain
         ' Only the program folder is checked for ffplay.
         If My.Computer.FileSystem.FileExists(AppPath & "\ffplay.exe") Then
             ' Plays the first selected file, or the first file in the list when nothing is
-            ' selected.
+            ' selected. An empty list plays nothing.
             If frmMainSub.lvFiles.SelectedItems.Count > 0 Then
                 fileNumber = frmMainSub.lvFiles.SelectedIndices(0)
             ElseIf frmMainSub.lvFiles.Items.Count > 0 Then
                 fileNumber = 0
+            Else
+                Exit Sub
             End If
             shellPrompt = "ffplay " & Chr(34) & Jobs(fileNumber).inputFile.File & Chr(34)
             Call ShellAndWaitForTermination(shellPrompt, AppWinStyle.NormalFocus, "", 2000000000)

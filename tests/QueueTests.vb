@@ -132,6 +132,14 @@ Public Class QueueTests
     End Sub
 
     <Fact>
+    Public Sub PlayWithAnEmptyQueueOpensNothing()
+        OnUI(Sub()
+                 Main.Clear()
+                 Main.Play()
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PlayWithoutFFplaySaysItIsMissing()
         OnUI(Sub()
                  Queue(Clip())
