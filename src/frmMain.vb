@@ -273,7 +273,7 @@ Public Class frmMain
                     ' red. Several checks can fire for the same file, and their messages
                     ' accumulate.
                     With .inputFile.MediaInfo
-                        If Int(.General.AudioStreams) = 0 And .General.VideoStreams = 0 Then
+                        If Val(.General.AudioStreams) = 0 And Val(.General.VideoStreams) = 0 Then
                             Jobs(i).Warnings.Enabled = True
                             Jobs(i).Warnings.Message += "MediaInfo could not detect the file format     " & vbCrLf
                             Jobs(i).Warnings.Message += "MediaInfo could not find any audio or video streams     " & vbCrLf
