@@ -54,6 +54,7 @@ Module Common
 				ShellAndWaitForTermination = False
 			End If
 		Loop While lRunningStatus = STILL_ACTIVE
+		CloseHandle(lProcessHandle)
 		Exit Function
 
 		'If an error occurs
@@ -142,9 +143,9 @@ Problem:
 
 		Dim TimerStart As Double
 		Dim TimerEnd As Double
-		TimerStart = DateAndTime.Timer
+		TimerStart = Now.Ticks / TimeSpan.TicksPerSecond
 		TimerEnd = TimerStart + X
-		While DateAndTime.Timer < TimerEnd
+		While Now.Ticks / TimeSpan.TicksPerSecond < TimerEnd
 			Application.DoEvents()
 			Sleep(100)
 		End While
@@ -182,7 +183,7 @@ Problem:
 			For x = 0 To bmp.Width - 1
 				c = bmp.GetPixel(x, y)
 				'ignore black border
-				If c.R <> 0 And c.G <> 0 And c.B <> 0 Then
+				If c.R <> 0 Or c.G <> 0 Or c.B <> 0 Then
 					'check for white
 					If Not (c.R >= 250 And c.G >= 250 And c.B >= 250) Then
 						If left <= 0 And left < x Then

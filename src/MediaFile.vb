@@ -73,6 +73,7 @@ Public Class MediaFile
             Dim V As Boolean
             For Each Info In Lines
                 Pair = Split(Info, ":")
+                Type = ""
 
                 If Info = "" Then
                 ElseIf Info.Contains("#") Then

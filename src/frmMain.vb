@@ -142,6 +142,7 @@ Public Class frmMain
                         Do
                             Application.DoEvents()
                         Loop While Not Proc.HasExited
+                        Proc.Close()
 
                         ' Size 0 stands for "no output file was produced". CheckForCrash is given
                         ' this job together with the exact command line that was used.
@@ -471,7 +472,7 @@ Public Class frmMain
         frmVideo.pForm.Hide()
         frmAudio.pForm.Hide()
         frmAdvancedOptions.pForm.Hide()
-        frmAdvancedOptions.pForm.Hide()
+        frmTime.pForm.Hide()
         frmSettingsArgs.pForm.Hide()
         frmFormat.pForm.Show()
 
