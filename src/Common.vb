@@ -136,8 +136,8 @@ Problem:
 	End Function
 
 	''' <summary>
-	''' X is in seconds, as Timer counts seconds. The check runs every 100 ms, so the wait lasts at
-	''' least X seconds.
+	''' X is in seconds, counted on the clock's ticks, which go on past midnight. The check runs every
+	''' 100 ms, so the wait lasts at least X seconds.
 	''' </summary>
 	Public Sub WasteTime(ByVal X As Double)
 
