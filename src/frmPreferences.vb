@@ -144,7 +144,7 @@ Public Class frmPreferences
 
 
         ' Also pushes the saved thread settings into frmAdvancedOptions, the count first: the list
-        ' starts empty, and the tick's handler saves whatever count it shows.
+        ' starts empty, and the tick's handler saves any number it shows.
         My.Forms.frmAdvancedOptions.cmbThreads.Text = CStr(My.Settings.Threads)
 
 
