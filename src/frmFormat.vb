@@ -1168,7 +1168,7 @@ Public Class frmFormat
     ''' Codec_Video must be mapped before the defaults are reset, because SetVideoCodecDefaults
     ''' reads Codec_Video and Format.
     ''' </summary>
-    Private Sub cmbVideo_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideo_Codec.SelectedIndexChanged
+    Private Sub cmbVideo_Codec_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVideo_Codec.SelectedIndexChanged
 
         SetVideoCodec()
         SetVideoCodecDefaults()
@@ -1179,14 +1179,14 @@ Public Class frmFormat
     ''' Codec_Audio must be mapped before the defaults are reset, because SetAudioCodecDefaults
     ''' reads Codec_Audio and Format.
     ''' </summary>
-    Private Sub cmbAudio_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAudio_Codec.SelectedIndexChanged
+    Private Sub cmbAudio_Codec_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbAudio_Codec.SelectedIndexChanged
         SetAudioCodec()
         SetFormat()
         SetAudioCodecDefaults()
         ShowNavOptions()
     End Sub
 
-    Private Sub cmbFormat_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFormat.SelectedIndexChanged
+    Private Sub cmbFormat_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbFormat.SelectedIndexChanged
         SetFormat()
         ' SetFormat must run before ChangeCodecList. Filling the codec lists sets
         ' cmbVideo_Codec.Text and cmbAudio_Codec.Text, which fires their SelectedIndexChanged handlers, and
