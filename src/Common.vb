@@ -20,7 +20,6 @@ Module Common
 
 		On Error GoTo Problem
 
-		Dim ShellPID As Integer
 		Dim lRunningStatus As Integer
 		Dim lProcessHandle As Integer
 		Dim lngStartTime As Integer

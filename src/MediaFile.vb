@@ -13,7 +13,6 @@ Public Class MediaFile
     Public MediaInfo As New _MediaInfo
     Public objMediaInfo As New MediaInfo
     Public Size As Long
-    Dim s As String
     Public Class _MediaInfo
         Public InfoAvailable As Boolean = False
         Public AllInfo As String = ""

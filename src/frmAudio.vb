@@ -51,8 +51,7 @@ Public Class frmAudio
     ''' with no matching case leaves the previous text in place.
     ''' </summary>
     Private Sub trbAudio_Bitrate_Scroll(sender As System.Object, e As System.EventArgs) Handles trbAudio_Bitrate.Scroll
-        Dim tmpCodec As String = frmFormat.Codec_Audio
-        Select Case tmpCodec
+        Select Case frmFormat.Codec_Audio
             Case "libamr_nb"
                 Select Case trbAudio_Bitrate.Value
                     Case 1

@@ -16,9 +16,6 @@ Public Class frmLAME_Advanced
     Function getMoreOptions() As String
         Dim Command As String = ""
 
-
-        Command += ""
-
         If chkDeinterlace.Checked = True Then
             Command = Command + " -deinterlace"
 

@@ -8,7 +8,6 @@ Public Class frmMain
 #Region "VARIABLE DEFINITIONS"
     Public AppPath As String
     Public VideoPath As String
-    Dim fileInfo As System.IO.FileInfo
 
     Public WindowBorderTop As Integer
     Public WindowBorder As Integer
@@ -147,8 +146,7 @@ Public Class frmMain
                         ' Size 0 stands for "no output file was produced". CheckForCrash is given
                         ' this job together with the exact command line that was used.
                         If My.Computer.FileSystem.FileExists(Job.outputFile.File) Then
-                            fileInfo = My.Computer.FileSystem.GetFileInfo(Job.outputFile.File)
-                            Job.outputFile.Size = fileInfo.Length
+                            Job.outputFile.Size = My.Computer.FileSystem.GetFileInfo(Job.outputFile.File).Length
                         Else
                             Job.outputFile.Size = 0
                         End If

@@ -5,14 +5,11 @@ Public Class frmPreferences
 
         ' Each chosen font is saved with Regular style, so any bold or italic picked in the dialog
         ' is dropped.
-        Dim newFontTextStyle As New Font(dlgTextFont.Font, Drawing.FontStyle.Regular)
-        My.Settings.TextFont = newFontTextStyle
+        My.Settings.TextFont = New Font(dlgTextFont.Font, Drawing.FontStyle.Regular)
 
-        Dim newFontListStyle As New Font(dlgListFont.Font, Drawing.FontStyle.Regular)
-        My.Settings.ListFont = newFontListStyle
+        My.Settings.ListFont = New Font(dlgListFont.Font, Drawing.FontStyle.Regular)
 
-        Dim newFontMonoStyle As New Font(dlgMonoFont.Font, Drawing.FontStyle.Regular)
-        My.Settings.MonoFont = newFontMonoStyle
+        My.Settings.MonoFont = New Font(dlgMonoFont.Font, Drawing.FontStyle.Regular)
 
 
         ' Only the three listed names are stored; anything else typed into the combo box is saved

@@ -1,6 +1,5 @@
 Public Class frmProfiles
 
-    Dim K As Integer
     Dim File As String
     Dim s As String
 

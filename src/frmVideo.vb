@@ -1,7 +1,5 @@
 Public Class frmVideo
 
-    Private K As Integer
-
     ''' <summary>
     ''' This also fires on uncheck, when another option in the group is picked, so this handler
     ''' alone disables the list again.
