@@ -58,18 +58,18 @@ Public Class QueueTests
                  Dim Text As String = Path.Combine(MediaFolder, "notes.txt")
                  File.WriteAllText(Text, "no media here")
                  Queue(Clip(), Tone(), Text)
-                 Dim Sub_ As frmMainSub = MyProject.Forms.frmMainSub
-                 Assert.Equal(Main.Jobs(0).inputFile.MediaInfo.AllInfo, Sub_.txtInfo.Text)
+                 Dim MainSub As frmMainSub = MyProject.Forms.frmMainSub
+                 Assert.Equal(Main.Jobs(0).inputFile.MediaInfo.AllInfo, MainSub.txtInfo.Text)
                  Files.Items(1).Selected = True
-                 Assert.Contains("Format                          : Wave", Sub_.txtInfo.Text)
-                 Assert.Equal(MySettings.Default.MonoFont, Sub_.txtInfo.Font)
+                 Assert.Contains("Format                          : Wave", MainSub.txtInfo.Text)
+                 Assert.Equal(MySettings.Default.MonoFont, MainSub.txtInfo.Font)
 
-                 Sub_.mnuInfoPanel.PerformClick()
-                 Assert.Same(Sub_.pDouble.Panel1, Files.Parent)
-                 Assert.True(Sub_.pDouble.Visible)
-                 Sub_.mnuInfoPanel.PerformClick()
+                 MainSub.mnuInfoPanel.PerformClick()
+                 Assert.Same(MainSub.pDouble.Panel1, Files.Parent)
+                 Assert.True(MainSub.pDouble.Visible)
+                 MainSub.mnuInfoPanel.PerformClick()
                  Assert.Same(Main.pSingle, Files.Parent)
-                 Assert.False(Sub_.pDouble.Visible)
+                 Assert.False(MainSub.pDouble.Visible)
                  Assert.Equal(Main.pSingle.Width - 10, Files.Width)
 
                  Raise(Files, "OnItemMouseHover", New ListViewItemMouseHoverEventArgs(Files.Items(2)))
