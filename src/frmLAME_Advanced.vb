@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class frmLAME_Advanced
 
-    Private Sub frmAdvanced_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub frmLAME_Advanced_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
     End Sub
 
@@ -454,7 +454,7 @@ Public Class frmLAME_Advanced
 
     End Sub
 
-    Private Sub frmAdvanced_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmLAME_Advanced_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         RemoveTextSelection(Panel1)
 
         ' Fits the window around pForm using the main form's border sizes. The height adds the top
